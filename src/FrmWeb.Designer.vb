@@ -17,5 +17,30 @@ Partial Class FrmWeb
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.WebBrowser1 = New System.Windows.Forms.WebBrowser
+        Me.SuspendLayout()
+        '
+        'WebBrowser1
+        '
+        Me.WebBrowser1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.WebBrowser1.Location = New System.Drawing.Point(0, 0)
+        Me.WebBrowser1.Name = "WebBrowser1"
+        Me.WebBrowser1.Size = New System.Drawing.Size(784, 562)
+        Me.WebBrowser1.TabIndex = 0
+        '
+        'FrmWeb
+        '
+        Me.ClientSize = New System.Drawing.Size(784, 562)
+        Me.Controls.Add(Me.WebBrowser1)
+        Me.Name = "FrmWeb"
+        Me.ResumeLayout(False)
+
+    End Sub
+
     Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
 End Class

@@ -14,4 +14,9 @@ Module Mod_Main
         old_acctor_mc()
     End Sub
 
+    Private Sub old_acctor_mc()
+        UserConfig_FilePath = Global.System.Configuration.ConfigurationManager.OpenExeConfiguration(Global.System.Configuration.ConfigurationUserLevel.PerUserRoamingAndLocal).FilePath
+        MeTitle = My.Application.Info.Title
+    End Sub
+
 End Module

@@ -17,7 +17,30 @@ Partial Class ProcessBar
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
-   
+    '注意: 以下过程是 Windows 窗体设计器所必需的
+    '可以使用 Windows 窗体设计器修改它。
+    '不要使用代码编辑器修改它。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.ProgressBar1 = New System.Windows.Forms.ProgressBar
+        Me.SuspendLayout()
+        '
+        'ProgressBar1
+        '
+        Me.ProgressBar1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ProgressBar1.Location = New System.Drawing.Point(0, 0)
+        Me.ProgressBar1.Name = "ProgressBar1"
+        Me.ProgressBar1.Size = New System.Drawing.Size(400, 30)
+        Me.ProgressBar1.TabIndex = 0
+        '
+        'ProcessBar
+        '
+        Me.ClientSize = New System.Drawing.Size(400, 30)
+        Me.Controls.Add(Me.ProgressBar1)
+        Me.Name = "ProcessBar"
+        Me.ResumeLayout(False)
+
+    End Sub
 
     Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
 End Class

@@ -1,6 +1,6 @@
 ' Stand-in for the outside registration library dalvabexcom, which can't be had here.
 ' It has only the member that the program calls and registers nothing.
-Namespace dalvabexcom
+Namespace Global.dalvabexcom
     Public Module dalvabexcom
         Public Sub Startup()
         End Sub
