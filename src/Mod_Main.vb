@@ -11,10 +11,10 @@ Module Mod_Main
 
     Sub New()
         dalvabexcom.Startup()
-        old_acctor_mc()
+        SetConfigPathAndTitle()
     End Sub
 
-    Private Sub old_acctor_mc()
+    Private Sub SetConfigPathAndTitle()
         UserConfig_FilePath = Global.System.Configuration.ConfigurationManager.OpenExeConfiguration(Global.System.Configuration.ConfigurationUserLevel.PerUserRoamingAndLocal).FilePath
         MeTitle = My.Application.Info.Title
     End Sub
